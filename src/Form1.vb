@@ -23,6 +23,10 @@ Partial Public Class Form1
             err.SetError(txtu1, "U1 is empty")
         ElseIf txtr.Text = "" Then
             err.SetError(txtr, "r is empty")
+        ElseIf Not IsNumeric(txtu1.Text) OrElse Abs(CDbl(txtu1.Text)) > Integer.MaxValue Then
+            err.SetError(txtu1, "U1 is not a number or too big")
+        ElseIf Not IsNumeric(txtr.Text) OrElse Abs(CDbl(txtr.Text)) > Integer.MaxValue Then
+            err.SetError(txtr, "r is not a number or too big")
         Else
             ' Fractional text is rounded to the nearest even whole number, so "2.5" becomes 2.
             Dim iu1 As Integer = CType(txtu1.Text, Integer)
@@ -33,6 +37,8 @@ Partial Public Class Form1
             ElseIf ir = 0 Then
                 err.SetError(txtr, "U1 or r must not = 0")
             ElseIf ir > 32 Then
+                err.SetError(txtr, "R is too big !")
+            ElseIf Abs(iu1 * ir ^ 6) > Integer.MaxValue Then
                 err.SetError(txtr, "R is too big !")
             Else
                 err.Dispose()
@@ -64,6 +70,12 @@ Partial Public Class Form1
             err.SetError(txt2r, "Empty Field")
         ElseIf txt2n.Text = "" Then
             err.SetError(txt2n, "Empty Field")
+        ElseIf Not IsNumeric(txt2u1.Text) Then
+            err.SetError(txt2u1, "Not a Number")
+        ElseIf Not IsNumeric(txt2r.Text) Then
+            err.SetError(txt2r, "Not a Number")
+        ElseIf Not IsNumeric(txt2n.Text) Then
+            err.SetError(txt2n, "Not a Number")
         Else
             Dim sonx2 As Decimal = CType(txt2u1.Text, Decimal)
             Dim r2 As Decimal = CType(txt2r.Text, Decimal)
@@ -77,6 +89,8 @@ Partial Public Class Form1
                 err.SetError(txt2u1, "U1 or r must not = 0")
             ElseIf n2 = 0 Then
                 err.SetError(txt2n, "N=0 !")
+            ElseIf Not Abs(sonx2 * r2 ^ (n2 - 1)) < Decimal.MaxValue Then
+                err.SetError(result, "Un is too big or not a real number")
             Else
                 result.Text = ""
                 err.Dispose()
@@ -96,6 +110,12 @@ Partial Public Class Form1
             err.SetError(txt3r, "Empty Field")
         ElseIf txt3n.Text = "" Then
             err.SetError(txt3n, "Empty Field")
+        ElseIf Not IsNumeric(txt3u1.Text) Then
+            err.SetError(txt3u1, "Not a Number")
+        ElseIf Not IsNumeric(txt3r.Text) Then
+            err.SetError(txt3r, "Not a Number")
+        ElseIf Not IsNumeric(txt3n.Text) Then
+            err.SetError(txt3n, "Not a Number")
         Else
 
             Dim u1 As Decimal = CType(txt3u1.Text, Decimal)
@@ -116,13 +136,15 @@ Partial Public Class Form1
                 err.SetError(txt3u1, "U1 or r must not = 0")
             ElseIf n = 0 Then
                 err.SetError(txt3n, "N=0 !")
+            ElseIf r <> 1 AndAlso Not Abs((1 - r ^ n) / (1 - r) * u1) < Decimal.MaxValue Then
+                err.SetError(result3, "Sum is too big or not a real number")
             Else
                 Dim sum As Decimal
                 ' With r = 1 the closed formula divides by zero, so the sum is n * U1.
                 If r = 1 Then
                     sum = n * u1
                     result3.Text = "Sum= " + CType(sum, String)
-                    ' This returns before the error icons are disposed.
+                    err.Dispose()
                     Exit Sub
                 End If
                 result3.Text = ""
@@ -142,6 +164,10 @@ Partial Public Class Form1
             err.SetError(txta, "Empty Field")
         ElseIf txtb.Text = "" Then
             err.SetError(txtb, "Empty Field")
+        ElseIf Not IsNumeric(txta.Text) Then
+            err.SetError(txta, "Not a Number")
+        ElseIf Not IsNumeric(txtb.Text) Then
+            err.SetError(txtb, "Not a Number")
 
         Else
             Dim a As Decimal = CType(txta.Text, Decimal)

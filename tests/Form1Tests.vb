@@ -116,6 +116,32 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub TextThatIsNotANumberIsMarked()
+        Assert.Equal("U1 is not a number or too big", ErrorFor(Function(f) f.Button1, Series, 0, "abc"))
+        Assert.Equal("U1 is not a number or too big", ErrorFor(Function(f) f.Button1, Series, 0, "3000000000"))
+        Assert.Equal("r is not a number or too big", ErrorFor(Function(f) f.Button1, Series, 1, "abc"))
+        For i As Integer = 0 To 2
+            Assert.Equal("Not a Number", ErrorFor(Function(f) f.Button2, Un, i, "abc"))
+            Assert.Equal("Not a Number", ErrorFor(Function(f) f.Button3, Sum, i, "abc"))
+        Next
+        For i As Integer = 0 To 1
+            Assert.Equal("Not a Number", ErrorFor(Function(f) f.Button4, Middle, i, "abc"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ResultsTooBigOrNotRealAreMarked()
+        Using f As Form1 = Shown()
+            Find(f.Button1, Series(f), "3", "32")
+            Assert.Equal("R is too big !", f.err.GetError(f.txtr))
+            Find(f.Button2, Un(f), "3", "10", "40")
+            Assert.Equal("Un is too big or not a real number", f.err.GetError(f.result))
+            Find(f.Button3, Sum(f), "3", "-2", "2.5")
+            Assert.Equal("Sum is too big or not a real number", f.err.GetError(f.result3))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RatioAbove32IsTooBig()
         Assert.Equal("R is too big !", ErrorFor(Function(f) f.Button1, Series, 1, "33"))
     End Sub
