@@ -77,26 +77,26 @@ Partial Public Class Form1
         ElseIf Not IsNumeric(txt2n.Text) Then
             err.SetError(txt2n, "Not a Number")
         Else
-            Dim sonx2 As Decimal = CType(txt2u1.Text, Decimal)
+            Dim u1 As Decimal = CType(txt2u1.Text, Decimal)
             Dim r2 As Decimal = CType(txt2r.Text, Decimal)
             Dim n2 As Decimal = CType(txt2n.Text, Decimal)
-            If sonx2 = 0 Then
+            If u1 = 0 Then
                 err.SetError(txt2u1, "U1 or r must not = 0")
 
             ElseIf r2 = 0 Then
                 err.SetError(txt2r, "U1 or r must not = 0")
-            ElseIf sonx2 = 0 Then
+            ElseIf u1 = 0 Then
                 err.SetError(txt2u1, "U1 or r must not = 0")
             ElseIf n2 = 0 Then
                 err.SetError(txt2n, "N=0 !")
-            ElseIf Not Abs(sonx2 * r2 ^ (n2 - 1)) < Decimal.MaxValue Then
+            ElseIf Not Abs(u1 * r2 ^ (n2 - 1)) < Decimal.MaxValue Then
                 err.SetError(result, "Un is too big or not a real number")
             Else
                 result.Text = ""
                 err.Dispose()
                 ' Un = U1 * r^(n-1), computed in Double. Example: U1 = 3, r = 2, n = 5 gives 48. n
                 ' does not have to be a whole number.
-                Dim ans As Decimal = CType((sonx2 * (r2 ^ (n2 - 1))), Decimal)
+                Dim ans As Decimal = CType((u1 * (r2 ^ (n2 - 1))), Decimal)
                 Dim sans As String = CType(ans, String)
                 result.Text = "Un= " + sans
             End If
