@@ -97,8 +97,7 @@ Partial Public Class Form1
                 ' Un = U1 * r^(n-1), computed in Double. Example: U1 = 3, r = 2, n = 5 gives 48. n
                 ' does not have to be a whole number.
                 Dim ans As Decimal = CType((u1 * (r2 ^ (n2 - 1))), Decimal)
-                Dim sans As String = CType(ans, String)
-                result.Text = "Un= " + sans
+                result.Text = "Un= " + CType(ans, String)
             End If
         End If
     End Sub
@@ -151,8 +150,7 @@ Partial Public Class Form1
                 err.Dispose()
                 ' Sn = U1 * (1 - r^n) / (1 - r). Example: U1 = 3, r = 2, n = 4 gives 45.
                 sum = CType(((1 - (r ^ n)) / (1 - r)) * u1, Decimal)
-                Dim ssum As String = CType(sum, String)
-                result3.Text = "Sum= " + ssum
+                result3.Text = "Sum= " + CType(sum, String)
 
             End If
         End If
@@ -180,9 +178,8 @@ Partial Public Class Form1
                 result4.Text = ""
                 err.Dispose()
                 ' Example: A = 4, B = 9 gives 6.
-                Dim md As Double = Sqrt(CType((a * b), Double))
-                Dim smd As String = CType(md, String)
-                result4.Text = "MD= +/- " + smd
+                Dim md As Double = Sqrt(a * b)
+                result4.Text = "MD= +/- " + CType(md, String)
 
             End If
         End If
